@@ -66,6 +66,44 @@ Partial Public Class frmMain
         AddHandler mnuOpen.Click, AddressOf mnuOpen_Click
     End Sub
 
+    ''' <summary>
+    ''' Fills the control arrays, then opens the default list named in Default.dat. A missing
+    ''' file, an empty name or a list that can't be read gives a blank list instead.
+    ''' </summary>
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Temp As String
+        Fields(1) = txtField1
+        Fields(2) = txtField2
+        Fields(3) = txtField3
+        Fields(4) = txtField4
+        Fields(5) = txtField5
+        Fields(6) = txtField6
+        Fields(7) = txtField7
+        Fields(8) = txtField8
+        Labels(1) = lblField1
+        Labels(2) = lblField2
+        Labels(3) = lblField3
+        Labels(4) = lblField4
+        Labels(5) = lblField5
+        Labels(6) = lblField6
+        Labels(7) = lblField7
+        Labels(8) = lblField8
+        Labels(9) = lblList
+        Labels(10) = lblName
+        Labels(11) = lblAlias
+        Labels(12) = lblPicture
+        Try
+            FileName = "Default.dat"
+            FileOpen(1, FileName, OpenMode.Input)
+            Input(1, Temp)
+            FileClose(1)
+            OpenList(Temp)
+        Catch
+            FileClose(1)
+            Call mnuNew_Click(sender, e)
+        End Try
+    End Sub
+
     Private Sub btnNameAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNameAdd.Click
         Random2 = 0
         For Looper = 1 To ListSize
@@ -605,6 +643,15 @@ Partial Public Class frmMain
         LabelColor = 1
         TextColor = 0
         TextboxColor = 19
+        Call ShowList()
+        ' The blank list starts unchanged, so leaving straight away asks nothing.
+        Changes = False
+    End Sub
+
+    ''' <summary>
+    ''' Applies the four colour indices to the controls and refreshes the display and the menus.
+    ''' </summary>
+    Private Sub ShowList()
         BackColor = ColorChange(BackgroundColor)
         For Looper = 1 To 12
             Labels(Looper).BackColor = ColorChange(LabelColor)
@@ -638,8 +685,54 @@ Partial Public Class frmMain
         UpdatePicture(0)
         UpdateAlias(0)
         Call MenuOptions()
-        ' The blank list starts unchanged, so leaving straight away asks nothing.
-        Changes = False
+    End Sub
+
+    Private Sub mnuOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Results As DialogResult
+        Results = OpenFileDialog.ShowDialog
+        If Results <> DialogResult.Cancel Then
+            OpenList(OpenFileDialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the list with the one in the file: mnuNew clears the old one, ReadList fills the
+    ''' arrays and ShowList displays it. Changes stays False, as mnuNew leaves it.
+    ''' </summary>
+    Public Sub OpenList(ByVal Temp As String)
+        Call mnuNew_Click(Me, EventArgs.Empty)
+        ReadList(Temp, ListName, FieldName, BackgroundColor, LabelColor, TextColor, TextboxColor, Names, Aliases, PicturePath, FieldValue)
+        Call ShowList()
+    End Sub
+
+    ''' <summary>
+    ''' Reads a list in the layout that mnuSave_Click writes, one record per name into slots 1, 2
+    ''' and so on until end of file. frmSearch reads its own copy of the list through this too.
+    ''' </summary>
+    Public Shared Sub ReadList(ByVal Temp As String, ByRef ListName As String, ByVal FieldName() As String, ByRef BackgroundColor As Integer, ByRef LabelColor As Integer, ByRef TextColor As Integer, ByRef TextboxColor As Integer, ByVal Names() As String, ByVal Aliases(,) As String, ByVal PicturePath() As String, ByVal FieldValue(,) As String)
+        Dim Slot As Integer = 0
+        Dim Looper As Integer
+        FileOpen(1, Temp, OpenMode.Input)
+        Input(1, ListName)
+        For Looper = 1 To 8
+            Input(1, FieldName(Looper))
+        Next
+        Input(1, BackgroundColor)
+        Input(1, LabelColor)
+        Input(1, TextColor)
+        Input(1, TextboxColor)
+        Do Until EOF(1)
+            Slot = Slot + 1
+            Input(1, Names(Slot))
+            For Looper = 1 To 200
+                Input(1, Aliases(Slot, Looper))
+            Next
+            Input(1, PicturePath(Slot))
+            For Looper = 1 To 8
+                Input(1, FieldValue(Slot, Looper))
+            Next
+        Loop
+        FileClose(1)
     End Sub
 
     ''' <summary>

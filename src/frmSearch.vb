@@ -25,6 +25,18 @@ Partial Public Class frmSearch
     Dim Looper, Looper2, Looper3, Looper4 As Integer
 
     ''' <summary>
+    ''' Alias.dat holds the list's name, which frmMain's Search wrote; the list is read from its
+    ''' file into this form's own arrays.
+    ''' </summary>
+    Private Sub frmSearch_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Temp As String
+        FileOpen(1, "Alias.dat", OpenMode.Input)
+        Input(1, Temp)
+        FileClose(1)
+        frmMain.ReadList(Temp, ListName, FieldName, BackgroundColor, LabelColor, TextColor, TextboxColor, Names, Aliases, PicturePath, FieldValue)
+    End Sub
+
+    ''' <summary>
     ''' Rebuilds the hit list on every keystroke. Hits fill Values and WNames from slot 1, so
     ''' ItemsFound ends one past the last hit.
     ''' </summary>
