@@ -185,7 +185,6 @@ Partial Public Class frmMain
         FileOpen(1, FileName, OpenMode.Input)
         Input(1, BlankString)
         FileClose(1)
-        cboName.Text = BlankString
         Random = 0
         For Looper = 1 To ListSize
             If Names(Looper) = Blank2 And Random = 0 Then
@@ -193,6 +192,9 @@ Partial Public Class frmMain
                 Names(Looper) = BlankString
             End If
         Next
+        ' Set once the slot holds the new name, so that cboName_TextChanged finds it and shows its
+        ' fields, picture and aliases.
+        cboName.Text = BlankString
         ' If the old name was not found, Random stays 0 and UpdateName blanks the combo, replacing
         ' the text set above.
         UpdateName(Random)
@@ -340,7 +342,6 @@ Partial Public Class frmMain
         FileOpen(1, FileName, OpenMode.Input)
         Input(1, BlankString)
         FileClose(1)
-        cboAlias.Text = BlankString
         Random = 0
         For Looper = 1 To 200
             If Aliases(Random3, Looper) = Blank2 And Random = 0 Then
@@ -348,6 +349,8 @@ Partial Public Class frmMain
                 Aliases(Random3, Looper) = BlankString
             End If
         Next
+        UpdateAlias(Random3)
+        cboAlias.Text = BlankString
         Changes = True
     End Sub
 

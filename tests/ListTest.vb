@@ -66,9 +66,17 @@ Public MustInherit Class ListTest
         Answer(Caption, Sub(F) F.Controls.OfType(Of Button).First(Function(B) B.Text = Label).PerformClick())
     End Sub
 
-    ''' <summary>Answers the next file dialog with this file name.</summary>
+    ''' <summary>
+    ''' Answers the next file dialog with this file in the test's folder. The name is made whole,
+    ''' since Mono's dialog opens in the folder it last showed.
+    ''' </summary>
     Protected Sub Choose(Dialog As FileDialog, Path As String)
-        Dialog.FileName = Path
+        Dialog.FileName = IO.Path.Combine(Folder, Path)
         If TypeOf Dialog Is OpenFileDialog Then Answer("Open", "Open") Else Answer("Save As", "Save")
     End Sub
+
+    ''' <summary>The text of a message box; Mono's keeps it in a private field.</summary>
+    Protected Function Message(F As Form) As String
+        Return CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F))
+    End Function
 End Class
