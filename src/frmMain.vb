@@ -1085,6 +1085,11 @@ Partial Public Class frmMain
         Dim strText As String
         Dim Temp As String
 
+        ' Mono's printer graphics draws a unit as a point, not as the hundredth of an inch that
+        ' MarginBounds and this layout use, and the fourth name ran off the page. Its preview is
+        ' right as it is.
+        If Type.GetType("Mono.Runtime") IsNot Nothing And Not PrintDocument.PrintController.IsPreview Then e.Graphics.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+
         ' Print the title
         strText = "Page " & intPage
         e.Graphics.DrawString(strText, printFont, Brushes.Black, xPos, yPos)

@@ -48,10 +48,14 @@ Public MustInherit Class ListTest
     ''' it to Act. Started before the click that opens it, since ShowDialog does not return.
     ''' </summary>
     Protected Sub Answer(Caption As String, Act As Action(Of Form))
+        Answer(Function(F) F.Text = Caption, Act)
+    End Sub
+
+    Protected Sub Answer(Match As Func(Of Form, Boolean), Act As Action(Of Form))
         Dim Tick As New Timer With {.Interval = 50}
         AddHandler Tick.Tick, Sub()
                                   For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      If F.Text = Caption AndAlso F.Visible Then
+                                      If Match(F) AndAlso F.Visible Then
                                           Tick.Stop()
                                           Act(F)
                                           Exit For
@@ -63,16 +67,26 @@ Public MustInherit Class ListTest
 
     ''' <summary>Answers the form captioned Caption by pressing its button labelled Label.</summary>
     Protected Sub Answer(Caption As String, Label As String)
-        Answer(Caption, Sub(F) F.Controls.OfType(Of Button).First(Function(B) B.Text = Label).PerformClick())
+        Answer(Caption, Sub(F) Press(F, Label))
+    End Sub
+
+    Private Sub Press(F As Form, Label As String)
+        F.Controls.OfType(Of Button).First(Function(B) B.Text = Label).PerformClick()
     End Sub
 
     ''' <summary>
     ''' Answers the next file dialog with this file in the test's folder. The name is made whole,
-    ''' since Mono's dialog opens in the folder it last showed.
+    ''' since Mono's dialog opens in the folder it last showed. The dialog runs for a second
+    ''' first: it makes thumbnails of the pictures it lists and can deadlock when closed meanwhile.
     ''' </summary>
     Protected Sub Choose(Dialog As FileDialog, Path As String)
+        Dim Caption = If(TypeOf Dialog Is OpenFileDialog, "Open", "Save As")
+        Dim Ticks = 0
         Dialog.FileName = IO.Path.Combine(Folder, Path)
-        If TypeOf Dialog Is OpenFileDialog Then Answer("Open", "Open") Else Answer("Save As", "Save")
+        Answer(Function(F)
+                   If F.Text = Caption Then Ticks += 1
+                   Return Ticks > 20
+               End Function, Sub(F) Press(F, If(Caption = "Open", "Open", "Save")))
     End Sub
 
     ''' <summary>The text of a message box; Mono's keeps it in a private field.</summary>
