@@ -26,14 +26,19 @@ Partial Public Class frmSearch
 
     ''' <summary>
     ''' Alias.dat holds the list's name, which frmMain's Search wrote; the list is read from its
-    ''' file into this form's own arrays.
+    ''' file into this form's own arrays. A list never saved has no file, and then nothing is
+    ''' found.
     ''' </summary>
     Private Sub frmSearch_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Temp As String
         FileOpen(1, "Alias.dat", OpenMode.Input)
         Input(1, Temp)
         FileClose(1)
-        frmMain.ReadList(Temp, ListName, FieldName, BackgroundColor, LabelColor, TextColor, TextboxColor, Names, Aliases, PicturePath, FieldValue)
+        Try
+            frmMain.ReadList(Temp, ListName, FieldName, BackgroundColor, LabelColor, TextColor, TextboxColor, Names, Aliases, PicturePath, FieldValue)
+        Catch
+            FileClose(1)
+        End Try
     End Sub
 
     ''' <summary>

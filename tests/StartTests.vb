@@ -57,11 +57,17 @@ Public Class StartTests
 
     <Fact>
     Public Sub SearchFindsNamesFieldValuesAndAliasesOfTheList()
-        WriteList("Friends.lst", "Ann", "Bob")
         Dim Main = Start()
-        Main.OpenList("Friends.lst")
         Main.mnuSearch.PerformClick()
         Dim Search = Application.OpenForms.OfType(Of frmSearch).Single()
+        Search.txtSearch.Text = "Nickname"
+        Assert.Equal("", Search.lblValue1.Text)
+        Search.Close()
+
+        WriteList("Friends.lst", "Ann", "Bob")
+        Main.OpenList("Friends.lst")
+        Main.mnuSearch.PerformClick()
+        Search = Application.OpenForms.OfType(Of frmSearch).Single()
 
         Search.txtSearch.Text = "Bob"
         Assert.Equal("Name: Bob", Search.lblValue1.Text)
