@@ -21,14 +21,8 @@ Public Class EditTests
         Main.txtField1.Text = "Annie"
         Main.cboName.Text = "Bob"
         Main.mnuAddName.PerformClick()
-        Dim Said = ""
-        Answer("Error!", Sub(F)
-                             Said = Message(F)
-                             F.Close()
-                         End Sub)
         Main.cboName.Text = "Ann"
-        Main.btnNameAdd.PerformClick()
-        Assert.Equal("That name already exists in the list.", Said)
+        Assert.Equal("That name already exists in the list.", Message("Error!", AddressOf Main.btnNameAdd.PerformClick))
         Assert.Equal({"Ann", "Bob"}, Main.cboName.Items.Cast(Of String))
 
         Rename(Main, Main.btnNameRename, "Anna")
@@ -51,14 +45,8 @@ Public Class EditTests
         Main.btnAliasAdd.PerformClick()
         Main.cboAlias.Text = "Annie"
         Main.mnuAddAlias.PerformClick()
-        Dim Said = ""
-        Answer("Error!", Sub(F)
-                             Said = Message(F)
-                             F.Close()
-                         End Sub)
         Main.cboAlias.Text = "Nan"
-        Main.btnAliasAdd.PerformClick()
-        Assert.Equal("That alias already exists under this name.", Said)
+        Assert.Equal("That alias already exists under this name.", Message("Error!", AddressOf Main.btnAliasAdd.PerformClick))
         Assert.Equal({"Nan", "Annie"}, Main.cboAlias.Items.Cast(Of String))
 
         Main.cboAlias.Text = "Nan"

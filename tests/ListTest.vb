@@ -89,8 +89,17 @@ Public MustInherit Class ListTest
                End Function, Sub(F) Press(F, If(Caption = "Open", "Open", "Save")))
     End Sub
 
-    ''' <summary>The text of a message box; Mono's keeps it in a private field.</summary>
-    Protected Function Message(F As Form) As String
-        Return CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F))
+    ''' <summary>
+    ''' Clicks, closes the message box captioned Caption that the click shows and returns its text,
+    ''' which Mono's message box keeps in a private field.
+    ''' </summary>
+    Protected Function Message(Caption As String, Click As Action) As String
+        Dim Said = ""
+        Answer(Caption, Sub(F)
+                            Said = CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F))
+                            F.Close()
+                        End Sub)
+        Click()
+        Return Said
     End Function
 End Class

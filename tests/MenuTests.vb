@@ -125,13 +125,7 @@ Public Class MenuTests
     <Fact>
     Public Sub ListSizeCountsNamesAndAliases()
         WriteList("Friends.lst", "Ann", "Bob", "Cy")
-        Dim Said = ""
-        Answer("List Size", Sub(F)
-                                Said = Message(F)
-                                F.Close()
-                            End Sub)
-        Reopen("Friends.lst").mnuListSize.PerformClick()
-        Assert.Equal("This list contains 3 names and 6 aliases.", Said)
+        Assert.Equal("This list contains 3 names and 6 aliases.", Message("List Size", AddressOf Reopen("Friends.lst").mnuListSize.PerformClick))
     End Sub
 
     <Fact>
