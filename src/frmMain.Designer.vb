@@ -282,7 +282,7 @@ Partial Public Class frmMain
         'mnuExit
         '
         Me.mnuExit.Index = 10
-        Me.mnuExit.Shortcut = System.Windows.Forms.Shortcut.CtrlX
+        Me.mnuExit.Shortcut = System.Windows.Forms.Shortcut.CtrlQ
         Me.mnuExit.Text = "E&xit"
         '
         'MenuItem2

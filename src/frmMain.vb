@@ -185,6 +185,13 @@ Partial Public Class frmMain
         FileOpen(1, FileName, OpenMode.Input)
         Input(1, BlankString)
         FileClose(1)
+        ' A new name that another entry already has is refused, as btnNameAdd_Click refuses it.
+        For Looper = 1 To ListSize
+            If Names(Looper) = BlankString And Names(Looper) <> "" And BlankString <> Blank2 Then
+                MessageBox.Show("That name already exists in the list.", "Error!", MessageBoxButtons.OK)
+                Exit Sub
+            End If
+        Next
         Random = 0
         For Looper = 1 To ListSize
             If Names(Looper) = Blank2 And Random = 0 Then
@@ -251,6 +258,8 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub UpdatePicture(ByVal Temp As Integer)
+        ' The image shown so far is released, since Image.FromFile keeps its file open.
+        If picPicture.Image IsNot Nothing Then picPicture.Image.Dispose()
         If Temp > 0 Then
             txtPicture.Text = PicturePath(Temp)
             Try
@@ -296,7 +305,9 @@ Partial Public Class frmMain
                 ' shown.
                 If Aliases(Random3, Looper) = "" And Random = 0 Then Random = Looper
             Next
-            If Random > 0 Then
+            ' Random3 is 0 when the name box holds no stored name, and slot 0 is never shown or
+            ' saved, so nothing is added then.
+            If Random > 0 And Random3 > 0 Then
                 Aliases(Random3, Random) = cboAlias.Text
                 UpdateAlias(Random3)
                 Call MenuOptions()
@@ -631,7 +642,7 @@ Partial Public Class frmMain
             Next
             PicturePath(Looper) = ""
             For Looper2 = 1 To 8
-                FieldValue(ListSize, Looper2) = ""
+                FieldValue(Looper, Looper2) = ""
             Next
         Next
         FieldName(1) = "Nickname"
@@ -1072,7 +1083,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Each page covers four slots, intName to intName + 3, not four names. Empty slots use up the
     ''' page's share, so a page can show fewer names. intName advances once per slot, so the next
-    ''' page starts after them: slots 1 to 4 here, then 5 to 8.
+    ''' page starts after them, at the first slot that holds a name: slots 1 to 4 here, then 5 to 8.
     ''' </summary>
     Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
         Dim printFont As Font = New Font("Arial", 10)
@@ -1149,10 +1160,14 @@ Partial Public Class frmMain
             End If
         Next
         Try
-            ' Another page follows only if one of the next three slots holds a name. On the last
+            ' Another page follows only if a later slot holds a name, and it starts at that slot,
+            ' so a run of deleted names neither ends the job nor prints empty pages. On the last
             ' possible page, starting at slot 497, intName reaches 501, past the top index of 500.
             ' Names(intName) then throws and the Catch ends the job.
-            If Names(intName) <> "" Or Names(intName + 1) <> "" Or Names(intName + 2) <> "" Then
+            Do While intName < ListSize And Names(intName) = ""
+                intName = intName + 1
+            Loop
+            If Names(intName) <> "" Then
                 e.HasMorePages = True
                 intPage = intPage + 1
 
@@ -1162,6 +1177,9 @@ Partial Public Class frmMain
         Catch
             e.HasMorePages = False
         End Try
+        printFont.Dispose()
+        printFont2.Dispose()
+        printFont3.Dispose()
     End Sub
 
     Private Sub mnuPrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPrintPreview.Click

@@ -52,9 +52,10 @@ Partial Public Class frmSearch
             Values(Looper) = ""
             WNames(Looper) = ""
         Next
-        ' Only entries 1 to 100 are scanned and slot 0 is never read. For each entry the name is
+        ' Entries 1 to ListSize are scanned and slot 0 is never read. For each entry the name is
         ' checked first, then fields 1 to 8, then aliases 1 to 200, which sets the listing order.
-        For Looper = 1 To 100
+        ' The field and alias hits check the limit too, so one entry can't fill past slot 99.
+        For Looper = 1 To ListSize
             If ItemsFound < 100 Then
                 ' The empty check stops blank fields from matching, so an empty search box finds
                 ' nothing.
@@ -64,14 +65,14 @@ Partial Public Class frmSearch
                     ItemsFound = ItemsFound + 1
                 End If
                 For Looper2 = 1 To 8
-                    If FieldValue(Looper, Looper2) = txtSearch.Text And FieldValue(Looper, Looper2) <> "" Then
+                    If FieldValue(Looper, Looper2) = txtSearch.Text And FieldValue(Looper, Looper2) <> "" And ItemsFound < 100 Then
                         Values(ItemsFound) = FieldName(Looper2) & ": " & FieldValue(Looper, Looper2)
                         WNames(ItemsFound) = Names(Looper)
                         ItemsFound = ItemsFound + 1
                     End If
                 Next
                 For Looper2 = 1 To 200
-                    If Aliases(Looper, Looper2) = txtSearch.Text And Aliases(Looper, Looper2) <> "" Then
+                    If Aliases(Looper, Looper2) = txtSearch.Text And Aliases(Looper, Looper2) <> "" And ItemsFound < 100 Then
                         Values(ItemsFound) = "Alias: " & Aliases(Looper, Looper2)
                         WNames(ItemsFound) = Names(Looper)
                         ItemsFound = ItemsFound + 1

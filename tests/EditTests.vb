@@ -120,5 +120,9 @@ Public Class EditTests
         Main.cboName.Text = ""
         Assert.False(Main.mnuRemoveName.Enabled)
         Assert.False(Main.btnAliasRename.Enabled)
+
+        ' The cut key in a field is left to the field: no menu's shortcut ends the program.
+        Dim Cut = Windows.Forms.Message.Create(Main.txtField1.Handle, &H100, CType(Keys.X, IntPtr), IntPtr.Zero)
+        Assert.False(CBool(GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.txtField1, {Cut, Keys.Control Or Keys.X})))
     End Sub
 End Class

@@ -44,18 +44,25 @@ Public Class PrintTests
 
     <Fact>
     Public Sub PrintPreviewShowsTheSamePagesAndCloses()
-        WriteList("Friends.lst", "Ann", "Bob", "Cy", "Dee", "Eve", "Fay")
+        WriteList("Friends.lst", "Ann", "Bob", "Cy", "Dee", "Eve", "Fay", "Gus", "Hal")
         Dim Main = Start()
         Main.OpenList("Friends.lst")
         Dim Preview = Main.PrintPreviewDialog.PrintPreviewControl
         Dim Shown = Function() CType(Preview.GetType().GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Preview), Array)
-        Dim Pages = 0
-        Answer(Function(F) F Is Main.PrintPreviewDialog AndAlso Shown() IsNot Nothing, Sub(F)
-                                                                                          Pages = Shown().Length
-                                                                                          F.Close()
-                                                                                      End Sub)
-        Main.mnuPrintPreview.PerformClick()
-        Assert.Equal(2, Pages)
-        Assert.False(Main.PrintPreviewDialog.Visible)
+        ' The second time slots 5 to 7 are emptied, and Hal in slot 8 still gets a page.
+        For Each Deleted In {"", "Eve Fay Gus"}
+            For Each Name In Deleted.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                Main.cboName.Text = Name
+                Main.btnNameDelete.PerformClick()
+            Next
+            Dim Pages = 0
+            Answer(Function(F) F Is Main.PrintPreviewDialog AndAlso Shown() IsNot Nothing, Sub(F)
+                                                                                              Pages = Shown().Length
+                                                                                              F.Close()
+                                                                                          End Sub)
+            Main.mnuPrintPreview.PerformClick()
+            Assert.Equal(2, Pages)
+            Assert.False(Main.PrintPreviewDialog.Visible)
+        Next
     End Sub
 End Class

@@ -80,6 +80,24 @@ Public Class StartTests
         Search.txtSearch.Text = ""
         Assert.Equal("", Search.lblValue1.Text)
         Search.Close()
+
+        ' 150 names, each with all eight fields "x": hits stop at 99, and names past 100 are found.
+        FileOpen(1, "Many.lst", OpenMode.Output)
+        Write(1, "Many.lst", "1", "2", "3", "4", "5", "6", "7", "8", 19, 1, 0, 19)
+        For N = 1 To 150
+            Write(1, "N" & N)
+            Write(1, Enumerable.Repeat(CObj(""), 201).ToArray())
+            Write(1, Enumerable.Repeat(CObj("x"), 8).ToArray())
+        Next
+        FileClose(1)
+        Main.OpenList("Many.lst")
+        Main.mnuSearch.PerformClick()
+        Search = Application.OpenForms.OfType(Of frmSearch).Single()
+        Search.txtSearch.Text = "N150"
+        Assert.Equal("Name: N150", Search.lblValue1.Text)
+        Search.txtSearch.Text = "x"
+        Assert.Equal(92, Search.ScrollBar.Maximum)
+        Search.Close()
     End Sub
 
     <Fact>
