@@ -1161,9 +1161,9 @@ Partial Public Class frmMain
         Next
         Try
             ' Another page follows only if a later slot holds a name, and it starts at that slot,
-            ' so a run of deleted names neither ends the job nor prints empty pages. On the last
-            ' possible page, starting at slot 497, intName reaches 501, past the top index of 500.
-            ' Names(intName) then throws and the Catch ends the job.
+            ' so a run of deleted names neither ends the job nor prints empty pages. A page that
+            ' runs past slot 500 takes intName past the top index of 500. Names(intName) then
+            ' throws and the Catch ends the job.
             Do While intName < ListSize And Names(intName) = ""
                 intName = intName + 1
             Loop
