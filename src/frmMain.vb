@@ -37,12 +37,9 @@ Partial Public Class frmMain
     ''' </summary>
     Dim Looper As Integer
     Dim Looper2 As Integer
-    Dim Looper3 As Integer
-    Dim Looper4 As Integer
-    Dim Random As Integer
-    Dim Random2 As Integer
-    Dim Random3 As Integer
-    Dim Random4 As Integer
+    Dim Slot As Integer
+    Dim MatchSlot As Integer
+    Dim NameSlot As Integer
     Dim FileName As String
     ''' <summary>
     ''' STOPPER is 1 only while UpdateFields fills the eight textboxes. During that time the
@@ -105,33 +102,33 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnNameAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNameAdd.Click
-        Random2 = 0
+        MatchSlot = 0
         For Looper = 1 To ListSize
-            ' Scans every slot; Random2 ends as the last match, or 0 if there is none.
-            If Names(Looper) = cboName.Text Then Random2 = Looper
+            ' Scans every slot; MatchSlot ends as the last match, or 0 if there is none.
+            If Names(Looper) = cboName.Text Then MatchSlot = Looper
         Next
-        If Random2 = 0 Then
-            Random = 0
+        If MatchSlot = 0 Then
+            Slot = 0
             For Looper = 1 To ListSize
-                ' "And Random = 0" keeps the first free slot. When all 500 slots are taken, Random
+                ' "And Slot = 0" keeps the first free slot. When all 500 slots are taken, Slot
                 ' stays 0 and nothing is added, with no message.
-                If Names(Looper) = "" And Random = 0 Then Random = Looper
+                If Names(Looper) = "" And Slot = 0 Then Slot = Looper
             Next
-            If Random > 0 Then
-                Names(Random) = cboName.Text
+            If Slot > 0 Then
+                Names(Slot) = cboName.Text
                 ' The slot is cleared before use, so a new entry never shows values left in that
                 ' row.
                 For Looper = 1 To 8
-                    FieldValue(Random, Looper) = ""
+                    FieldValue(Slot, Looper) = ""
                 Next
                 For Looper = 1 To 200
-                    Aliases(Random, Looper) = ""
+                    Aliases(Slot, Looper) = ""
                 Next
-                PicturePath(Random) = ""
-                UpdateName(Random)
-                UpdateFields(Random)
-                UpdatePicture(Random)
-                UpdateAlias(Random)
+                PicturePath(Slot) = ""
+                UpdateName(Slot)
+                UpdateFields(Slot)
+                UpdatePicture(Slot)
+                UpdateAlias(Slot)
                 Call MenuOptions()
                 Changes = True
             End If
@@ -141,26 +138,26 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnNameDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNameDelete.Click
-        Random = 0
+        Slot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = cboName.Text And Random = 0 Then Random = Looper
+            If Names(Looper) = cboName.Text And Slot = 0 Then Slot = Looper
         Next
-        If Random > 0 Then
-            Names(Random) = ""
+        If Slot > 0 Then
+            Names(Slot) = ""
             For Looper = 1 To 8
-                FieldValue(Random, Looper) = ""
+                FieldValue(Slot, Looper) = ""
             Next
             For Looper = 1 To 200
-                Aliases(Random, Looper) = ""
+                Aliases(Slot, Looper) = ""
             Next
-            PicturePath(Random) = ""
+            PicturePath(Slot) = ""
             ' Reset to 0 so the refresh calls clear the display instead of showing the emptied
             ' slot.
-            Random = 0
-            UpdateName(Random)
-            UpdateFields(Random)
-            UpdatePicture(Random)
-            UpdateAlias(Random)
+            Slot = 0
+            UpdateName(Slot)
+            UpdateFields(Slot)
+            UpdatePicture(Slot)
+            UpdateAlias(Slot)
             Call MenuOptions()
             Changes = True
         End If
@@ -192,19 +189,19 @@ Partial Public Class frmMain
                 Exit Sub
             End If
         Next
-        Random = 0
+        Slot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = Blank2 And Random = 0 Then
-                Random = Looper
+            If Names(Looper) = Blank2 And Slot = 0 Then
+                Slot = Looper
                 Names(Looper) = BlankString
             End If
         Next
         ' Set once the slot holds the new name, so that cboName_TextChanged finds it and shows its
         ' fields, picture and aliases.
         cboName.Text = BlankString
-        ' If the old name was not found, Random stays 0 and UpdateName blanks the combo, replacing
+        ' If the old name was not found, Slot stays 0 and UpdateName blanks the combo, replacing
         ' the text set above.
-        UpdateName(Random)
+        UpdateName(Slot)
         Changes = True
     End Sub
 
@@ -288,28 +285,28 @@ Partial Public Class frmMain
         End If
     End Sub
     Private Sub btnAliasAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAliasAdd.Click
-        Random3 = 0
+        NameSlot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = cboName.Text Then Random3 = Looper
+            If Names(Looper) = cboName.Text Then NameSlot = Looper
         Next
-        Random2 = 0
+        MatchSlot = 0
         For Looper = 1 To 200
             ' Exact match against this name's slots only, so the same alias may exist under other
             ' names.
-            If Aliases(Random3, Looper) = cboAlias.Text Then Random2 = Looper
+            If Aliases(NameSlot, Looper) = cboAlias.Text Then MatchSlot = Looper
         Next
-        If Random2 = 0 Then
-            Random = 0
+        If MatchSlot = 0 Then
+            Slot = 0
             For Looper = 1 To 200
                 ' First free alias slot. With all 200 in use, nothing is added and no message is
                 ' shown.
-                If Aliases(Random3, Looper) = "" And Random = 0 Then Random = Looper
+                If Aliases(NameSlot, Looper) = "" And Slot = 0 Then Slot = Looper
             Next
-            ' Random3 is 0 when the name box holds no stored name, and slot 0 is never shown or
+            ' NameSlot is 0 when the name box holds no stored name, and slot 0 is never shown or
             ' saved, so nothing is added then.
-            If Random > 0 And Random3 > 0 Then
-                Aliases(Random3, Random) = cboAlias.Text
-                UpdateAlias(Random3)
+            If Slot > 0 And NameSlot > 0 Then
+                Aliases(NameSlot, Slot) = cboAlias.Text
+                UpdateAlias(NameSlot)
                 Call MenuOptions()
                 Changes = True
             End If
@@ -319,17 +316,17 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnAliasDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAliasDelete.Click
-        Random3 = 0
+        NameSlot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = cboName.Text Then Random3 = Looper
+            If Names(Looper) = cboName.Text Then NameSlot = Looper
         Next
-        Random = 0
+        Slot = 0
         For Looper = 1 To 200
-            If Aliases(Random3, Looper) = cboAlias.Text And Random = 0 Then Random = Looper
+            If Aliases(NameSlot, Looper) = cboAlias.Text And Slot = 0 Then Slot = Looper
         Next
-        If Random > 0 Then
-            Aliases(Random3, Random) = ""
-            UpdateAlias(Random3)
+        If Slot > 0 Then
+            Aliases(NameSlot, Slot) = ""
+            UpdateAlias(NameSlot)
             Call MenuOptions()
             Changes = True
         End If
@@ -339,9 +336,9 @@ Partial Public Class frmMain
         Dim Changer As New frmRename
         Dim BlankString As String
         Dim Blank2 As String
-        Random3 = 0
+        NameSlot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = cboName.Text Then Random3 = Looper
+            If Names(Looper) = cboName.Text Then NameSlot = Looper
         Next
         FileName = "Alias.dat"
         BlankString = cboAlias.Text
@@ -353,14 +350,14 @@ Partial Public Class frmMain
         FileOpen(1, FileName, OpenMode.Input)
         Input(1, BlankString)
         FileClose(1)
-        Random = 0
+        Slot = 0
         For Looper = 1 To 200
-            If Aliases(Random3, Looper) = Blank2 And Random = 0 Then
-                Random = Looper
-                Aliases(Random3, Looper) = BlankString
+            If Aliases(NameSlot, Looper) = Blank2 And Slot = 0 Then
+                Slot = Looper
+                Aliases(NameSlot, Looper) = BlankString
             End If
         Next
-        UpdateAlias(Random3)
+        UpdateAlias(NameSlot)
         cboAlias.Text = BlankString
         Changes = True
     End Sub
@@ -379,16 +376,16 @@ Partial Public Class frmMain
 
     Private Sub btnSetPic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSetPic.Click
         Dim Results As DialogResult
-        Random3 = 0
+        NameSlot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = cboName.Text Then Random3 = Looper
+            If Names(Looper) = cboName.Text Then NameSlot = Looper
         Next
-        If Random3 > 0 Then
+        If NameSlot > 0 Then
             Results = OpenFileDialogPics.ShowDialog
             If Results <> DialogResult.Cancel Then
                 txtPicture.Text = OpenFileDialogPics.FileName
-                PicturePath(Random3) = txtPicture.Text
-                UpdatePicture(Random3)
+                PicturePath(NameSlot) = txtPicture.Text
+                UpdatePicture(NameSlot)
                 Changes = True
             End If
         End If
@@ -404,11 +401,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub txtField1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField1.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 1) = txtField1.Text
+            FieldValue(NameSlot, 1) = txtField1.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -416,11 +413,11 @@ Partial Public Class frmMain
 
     Private Sub txtField2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField2.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 2) = txtField2.Text
+            FieldValue(NameSlot, 2) = txtField2.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -428,11 +425,11 @@ Partial Public Class frmMain
 
     Private Sub txtField3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField3.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 3) = txtField3.Text
+            FieldValue(NameSlot, 3) = txtField3.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -440,11 +437,11 @@ Partial Public Class frmMain
 
     Private Sub txtField4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField4.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 4) = txtField4.Text
+            FieldValue(NameSlot, 4) = txtField4.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -452,11 +449,11 @@ Partial Public Class frmMain
 
     Private Sub txtField5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField5.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 5) = txtField5.Text
+            FieldValue(NameSlot, 5) = txtField5.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -464,11 +461,11 @@ Partial Public Class frmMain
 
     Private Sub txtField6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField6.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 6) = txtField6.Text
+            FieldValue(NameSlot, 6) = txtField6.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -476,11 +473,11 @@ Partial Public Class frmMain
 
     Private Sub txtField7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField7.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 7) = txtField7.Text
+            FieldValue(NameSlot, 7) = txtField7.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -488,11 +485,11 @@ Partial Public Class frmMain
 
     Private Sub txtField8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField8.TextChanged
         If STOPPER = 0 Then
-            Random3 = 0
+            NameSlot = 0
             For Looper = 1 To ListSize
-                If Names(Looper) = cboName.Text Then Random3 = Looper
+                If Names(Looper) = cboName.Text Then NameSlot = Looper
             Next
-            FieldValue(Random3, 8) = txtField8.Text
+            FieldValue(NameSlot, 8) = txtField8.Text
             Call MenuOptions()
             Changes = True
         End If
@@ -881,7 +878,6 @@ Partial Public Class frmMain
                     Next
                     OutputTotal = OutputTotal & "Alias':"
                     OutputTotal = OutputTotal & Chr(13) & Chr(10)
-                    Random = 0
                     ' Four alias slots per line, up to 50 lines; a group of four empty slots adds
                     ' no line.
                     For Looper2 = 1 To 200 Step 4
@@ -935,13 +931,13 @@ Partial Public Class frmMain
     ''' aliases; STOPPER keeps that blanking from being written back.
     ''' </summary>
     Private Sub cboName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboName.TextChanged
-        Random3 = 0
+        NameSlot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = cboName.Text Then Random3 = Looper
+            If Names(Looper) = cboName.Text Then NameSlot = Looper
         Next
-        Call UpdateFields(Random3)
-        Call UpdatePicture(Random3)
-        Call UpdateAlias(Random3)
+        Call UpdateFields(NameSlot)
+        Call UpdatePicture(NameSlot)
+        Call UpdateAlias(NameSlot)
         Call MenuOptions()
     End Sub
 
@@ -1092,7 +1088,6 @@ Partial Public Class frmMain
         Dim lineHeight As Single = printFont.GetHeight + 2
         Dim xPos As Single = e.MarginBounds.Left
         Dim yPos As Single = e.MarginBounds.Top
-        Dim Looper3 As Integer
         Dim strText As String
         Dim Temp As String
 
@@ -1111,11 +1106,9 @@ Partial Public Class frmMain
         yPos += lineHeight
         ' Print the names
         yPos += lineHeight
-        Looper3 = 0
         For Looper = intName To intName + 3
             intName = intName + 1
             If Names(Looper) <> "" Then
-                Looper3 = Looper3 + 1
                 strText = "Name:"
                 e.Graphics.DrawString(strText, printFont2, Brushes.Black, xPos, yPos)
                 ' Values are drawn at a fixed x of 230, whatever the page margins are.
@@ -1140,7 +1133,6 @@ Partial Public Class frmMain
                 strText = "Alias:"
                 e.Graphics.DrawString(strText, printFont2, Brushes.Black, xPos, yPos)
                 yPos += lineHeight
-                Random = 0
                 ' Five alias slots per printed line, so 200 slots give at most 40 lines. Lines
                 ' whose five slots are all empty are skipped.
                 For Looper2 = 1 To 200 Step 5
