@@ -165,40 +165,40 @@ Partial Public Class frmMain
 
     Private Sub btnNameRename_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNameRename.Click
         Dim Changer As New frmRename
-        Dim BlankString As String
-        Dim Blank2 As String
+        Dim NewName As String
+        Dim OldName As String
         FileName = "Alias.dat"
-        BlankString = cboName.Text
-        ' Blank2 keeps the old name, because BlankString is overwritten by the value read back.
-        Blank2 = cboName.Text
+        NewName = cboName.Text
+        ' Both start as the current name; NewName is then overwritten by the value read back.
+        OldName = cboName.Text
         ' Alias.dat on file number 1 carries values to and from the dialog forms. The current name
         ' goes out, frmRename runs modally, and the first value in the file is read back as the
         ' new name. Each FileOpen(1, ...) must be closed before the next, since the runtime
         ' refuses to open a file number that is already open.
         FileOpen(1, FileName, OpenMode.Output)
-        Write(1, BlankString)
+        Write(1, NewName)
         FileClose(1)
         Changer.ShowDialog()
         FileOpen(1, FileName, OpenMode.Input)
-        Input(1, BlankString)
+        Input(1, NewName)
         FileClose(1)
         ' A new name that another entry already has is refused, as btnNameAdd_Click refuses it.
         For Looper = 1 To ListSize
-            If Names(Looper) = BlankString And Names(Looper) <> "" And BlankString <> Blank2 Then
+            If Names(Looper) = NewName And Names(Looper) <> "" And NewName <> OldName Then
                 MessageBox.Show("That name already exists in the list.", "Error!", MessageBoxButtons.OK)
                 Exit Sub
             End If
         Next
         Slot = 0
         For Looper = 1 To ListSize
-            If Names(Looper) = Blank2 And Slot = 0 Then
+            If Names(Looper) = OldName And Slot = 0 Then
                 Slot = Looper
-                Names(Looper) = BlankString
+                Names(Looper) = NewName
             End If
         Next
         ' Set once the slot holds the new name, so that cboName_TextChanged finds it and shows its
         ' fields, picture and aliases.
-        cboName.Text = BlankString
+        cboName.Text = NewName
         ' If the old name was not found, Slot stays 0 and UpdateName blanks the combo, replacing
         ' the text set above.
         UpdateName(Slot)
@@ -334,31 +334,31 @@ Partial Public Class frmMain
 
     Private Sub btnAliasRename_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAliasRename.Click
         Dim Changer As New frmRename
-        Dim BlankString As String
-        Dim Blank2 As String
+        Dim NewAlias As String
+        Dim OldAlias As String
         NameSlot = 0
         For Looper = 1 To ListSize
             If Names(Looper) = cboName.Text Then NameSlot = Looper
         Next
         FileName = "Alias.dat"
-        BlankString = cboAlias.Text
-        Blank2 = cboAlias.Text
+        NewAlias = cboAlias.Text
+        OldAlias = cboAlias.Text
         FileOpen(1, FileName, OpenMode.Output)
-        Write(1, BlankString)
+        Write(1, NewAlias)
         FileClose(1)
         Changer.ShowDialog()
         FileOpen(1, FileName, OpenMode.Input)
-        Input(1, BlankString)
+        Input(1, NewAlias)
         FileClose(1)
         Slot = 0
         For Looper = 1 To 200
-            If Aliases(NameSlot, Looper) = Blank2 And Slot = 0 Then
+            If Aliases(NameSlot, Looper) = OldAlias And Slot = 0 Then
                 Slot = Looper
-                Aliases(NameSlot, Looper) = BlankString
+                Aliases(NameSlot, Looper) = NewAlias
             End If
         Next
         UpdateAlias(NameSlot)
-        cboAlias.Text = BlankString
+        cboAlias.Text = NewAlias
         Changes = True
     End Sub
 
