@@ -42,14 +42,10 @@ Public Class frmColor
     ''' same order.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim RetVal As Integer
-        RetVal = HScrollBar.Value
-        Dim F As String
-        F = "Alias.dat"
         ' Output mode replaces the existing file. The relative name resolves against the current
         ' directory.
-        FileOpen(1, F, OpenMode.Output)
-        Write(1, RetVal)
+        FileOpen(1, "Alias.dat", OpenMode.Output)
+        Write(1, HScrollBar.Value)
         FileClose(1)
         Me.Close()
     End Sub

@@ -22,17 +22,17 @@ Partial Public Class frmModify
     Private Sub frmModify_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Declare variables.
         Dim strFields(8) As String
-        Dim intCounterr As Integer
+        Dim intCounter As Integer
 
         'Open the file.
         With Me
             FileOpen(1, "Alias.dat", OpenMode.Input)
 
             'Set the variables.
-            For intCounterr = 1 To 8
+            For intCounter = 1 To 8
                 ' Slot 0 of the array is never used; slots 1 to 8 match txtField1 to txtField8.
-                Input(1, strFields(intCounterr))
-            Next intCounterr
+                Input(1, strFields(intCounter))
+            Next intCounter
             FileClose(1)
             .txtField1.Text = strFields(1)
             .txtField2.Text = strFields(2)
@@ -48,7 +48,7 @@ Partial Public Class frmModify
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         'Declare variables.
         Dim strFields(8) As String
-        Dim intCounterr As Integer
+        Dim intCounter As Integer
 
         'Set variables.
         strFields(1) = Me.txtField1.Text
@@ -63,11 +63,11 @@ Partial Public Class frmModify
         'Open the file.
         FileOpen(1, "Alias.dat", OpenMode.Output)
         'Write to the file.
-        For intCounterr = 1 To 8
+        For intCounter = 1 To 8
             ' Write quotes each value and separates them with commas, so Input in the Load handler
             ' reads them back in this same order.
-            Write(1, strFields(intCounterr))
-        Next intCounterr
+            Write(1, strFields(intCounter))
+        Next intCounter
         FileClose(1)
 
         'Close the form window.

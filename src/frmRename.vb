@@ -20,15 +20,15 @@ Partial Public Class frmRename
     ''' </summary>
     Private Sub frmRename_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Declare variables.
-        Dim strLastList As String
+        Dim strRename As String
 
         'Open file.
         FileOpen(1, "Alias.dat", OpenMode.Input)
 
         'Set the variables.
-        Input(1, strLastList)
+        Input(1, strRename)
         FileClose(1)
-        txtRename.Text = strLastList
+        txtRename.Text = strRename
     End Sub
 
     ''' <summary>
@@ -36,16 +36,16 @@ Partial Public Class frmRename
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         'Declare variables.
-        Dim strLastList As String
+        Dim strRename As String
 
         'Set the variable.
-        strLastList = txtRename.Text
+        strRename = txtRename.Text
 
         'Open the file.
         FileOpen(1, "Alias.dat", OpenMode.Output)
 
         'Write to file.
-        Write(1, strLastList)
+        Write(1, strRename)
         FileClose(1)
 
         'Close form window.
