@@ -22,7 +22,7 @@ Partial Public Class frmSearch
     Dim ItemsFound As Integer
     Dim Values(100) As String
     Dim WNames(100) As String
-    Dim Looper, Looper2, Looper3, Looper4 As Integer
+    Dim Looper, Looper2 As Integer
 
     ''' <summary>
     ''' Alias.dat holds the list's name, which frmMain's Search wrote; the list is read from its
