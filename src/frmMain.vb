@@ -867,17 +867,17 @@ Partial Public Class frmMain
             If FileName.EndsWith(".txt") = False Then FileName = FileName & ".txt"
             FileOpen(1, FileName, OpenMode.Output)
             OutputTotal = "List: " & ListName
-            OutputTotal = OutputTotal & Chr(13) & Chr(10)
+            OutputTotal = OutputTotal & vbCrLf
             For Looper = 1 To ListSize
                 If Names(Looper) <> "" Then
                     OutputTotal = OutputTotal & "Name: " & Names(Looper)
-                    OutputTotal = OutputTotal & Chr(13) & Chr(10)
+                    OutputTotal = OutputTotal & vbCrLf
                     For Looper2 = 1 To 8
                         OutputTotal = OutputTotal & FieldName(Looper2) & ": " & FieldValue(Looper, Looper2)
-                        OutputTotal = OutputTotal & Chr(13) & Chr(10)
+                        OutputTotal = OutputTotal & vbCrLf
                     Next
                     OutputTotal = OutputTotal & "Alias':"
-                    OutputTotal = OutputTotal & Chr(13) & Chr(10)
+                    OutputTotal = OutputTotal & vbCrLf
                     ' Four alias slots per line, up to 50 lines; a group of four empty slots adds
                     ' no line.
                     For Looper2 = 1 To 200 Step 4
@@ -888,10 +888,10 @@ Partial Public Class frmMain
                         If Aliases(Looper, Looper2 + 3) <> "" Then OutputMini = OutputMini & ", " & Aliases(Looper, Looper2 + 3)
                         If OutputMini <> "" Then
                             OutputTotal = OutputTotal & OutputMini
-                            OutputTotal = OutputTotal & Chr(13) & Chr(10)
+                            OutputTotal = OutputTotal & vbCrLf
                         End If
                     Next
-                    OutputTotal = OutputTotal & Chr(13) & Chr(10)
+                    OutputTotal = OutputTotal & vbCrLf
                 End If
             Next
             ' The whole export is one string passed to Write, which encloses it in double quotes.
@@ -903,15 +903,15 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuListSize_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuListSize.Click
-        Dim Numbers As Integer = 0
-        Dim Numbers2 As Integer = 0
+        Dim NameCount As Integer = 0
+        Dim AliasCount As Integer = 0
         For Looper = 1 To ListSize
-            If Names(Looper) <> "" Then Numbers = Numbers + 1
+            If Names(Looper) <> "" Then NameCount = NameCount + 1
             For Looper2 = 1 To 200
-                If Aliases(Looper, Looper2) <> "" Then Numbers2 = Numbers2 + 1
+                If Aliases(Looper, Looper2) <> "" Then AliasCount = AliasCount + 1
             Next
         Next
-        MessageBox.Show("This list contains " & Numbers & " names and " & Numbers2 & " aliases.", "List Size", MessageBoxButtons.OK)
+        MessageBox.Show("This list contains " & NameCount & " names and " & AliasCount & " aliases.", "List Size", MessageBoxButtons.OK)
     End Sub
 
     Private Sub mnuSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSearch.Click
